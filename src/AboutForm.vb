@@ -1,0 +1,5 @@
+''' <summary>
+''' Friend scope keeps this dialog inside the assembly.
+''' </summary>
+Friend Class AboutForm
+End Class
